@@ -1,0 +1,59 @@
+Partial Class Start
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnSendBoot As System.Windows.Forms.Button
+    Friend WithEvents cbxBootHex1 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbxShtdHex1 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbxRunHex1 As System.Windows.Forms.CheckBox
+    Friend WithEvents btnBootEdit As System.Windows.Forms.Button
+    Friend WithEvents btnShtdEdit As System.Windows.Forms.Button
+    Friend WithEvents btnRunEdit As System.Windows.Forms.Button
+    Friend WithEvents btnSendShutdown As System.Windows.Forms.Button
+    Friend WithEvents btnSendRunning As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents SynoraDB As Global.Synora.SynoraDB
+    Public WithEvents BefehleTypTableAdapter As Global.Synora.SynoraDBTableAdapters.BefehleTypTableAdapter
+    Friend WithEvents btnSendRS As System.Windows.Forms.Button
+    Friend WithEvents btnGetRS As System.Windows.Forms.Button
+    Friend WithEvents lbRS1Cat As System.Windows.Forms.Label
+    Friend WithEvents lbRS2Dev As System.Windows.Forms.Label
+    Friend WithEvents lbRS2Cat As System.Windows.Forms.Label
+    Friend WithEvents lbRS1Dev As System.Windows.Forms.Label
+    Friend WithEvents DatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbDatabase As System.Windows.Forms.Label
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActivateTestmodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents pbLogo1 As System.Windows.Forms.PictureBox
+    Friend WithEvents AddNewCategoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewDeviceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewCategoriesAndDevicesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditDevicesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents pbProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents TimerProgressbar As System.Windows.Forms.Timer
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents ActivateBtnTimer As System.Windows.Forms.Timer
+    Friend WithEvents cbxMirror As System.Windows.Forms.CheckBox
+    Friend WithEvents cbBuzzer As System.Windows.Forms.ComboBox
+    Friend WithEvents lbBuzzer As System.Windows.Forms.Label
+    Friend WithEvents lbIdleProcess As System.Windows.Forms.Label
+    Friend WithEvents lbPortSettings As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents cbDisplay As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDisplayType As System.Windows.Forms.Label
+    Friend WithEvents mtbDisplayID As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lbDisplayID As System.Windows.Forms.Label
+    Friend WithEvents lbDisplayIDDec As System.Windows.Forms.Label
+    Friend WithEvents lbNECid As System.Windows.Forms.Label
+    Friend WithEvents btnGetAll As System.Windows.Forms.Button
+
+End Class

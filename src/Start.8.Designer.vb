@@ -1,0 +1,52 @@
+Partial Class Start
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gbEth1 As GroupBox
+    Friend WithEvents lbEth1Dev As Label
+    Friend WithEvents cbHexDev3 As CheckBox
+    Friend WithEvents lbEth1Cat As Label
+    Friend WithEvents cbDev3 As ComboBox
+    Friend WithEvents cbKat3 As ComboBox
+    Friend WithEvents gbEth2 As GroupBox
+    Friend WithEvents lbEth2Dev As Label
+    Friend WithEvents cbHexDev4 As CheckBox
+    Friend WithEvents lbEth2Cat As Label
+    Friend WithEvents cbDev4 As ComboBox
+    Friend WithEvents cbKat4 As ComboBox
+    Public WithEvents KategorieBindingSourceDev3 As BindingSource
+    Public WithEvents KategorieBindingSourceDev4 As BindingSource
+    Friend WithEvents cbCmdDev4 As ComboBox
+    Friend WithEvents cbCmdDev3 As ComboBox
+    Friend WithEvents cbBoot1 As ComboBox
+    Friend WithEvents cbBootGPO1 As ComboBox
+    Friend WithEvents cbShtdGPO1 As ComboBox
+    Friend WithEvents cbShtd1 As ComboBox
+    Friend WithEvents cbxRunHexSub1 As CheckBox
+    Friend WithEvents tbRunCommandSub1 As TextBox
+    Public WithEvents cbRunCommandSub1 As ComboBox
+    Friend WithEvents lbRun1 As Label
+    Friend WithEvents cbxSub1 As CheckBox
+    Friend WithEvents cbRun1 As ComboBox
+    Friend WithEvents lbRunPort As Label
+    Friend WithEvents lbAmountCHRun As Label
+    Friend WithEvents cbAnzCh As ComboBox
+    Friend WithEvents cbxRunHexSub8 As CheckBox
+    Friend WithEvents tbRunCommandSub8 As TextBox
+    Public WithEvents cbRunCommandSub8 As ComboBox
+    Friend WithEvents cbxSub8 As CheckBox
+    Friend WithEvents cbxRunHex8 As CheckBox
+    Friend WithEvents mtbRunChannelName8 As MaskedTextBox
+    Friend WithEvents tbRunCommand8 As TextBox
+    Public WithEvents cbRunCommand8 As ComboBox
+    Friend WithEvents cbxRunHexSub7 As CheckBox
+    Friend WithEvents tbRunCommandSub7 As TextBox
+    Public WithEvents cbRunCommandSub7 As ComboBox
+    Friend WithEvents cbxSub7 As CheckBox
+    Friend WithEvents cbxRunHex7 As CheckBox
+    Friend WithEvents mtbRunChannelName7 As MaskedTextBox
+    Friend WithEvents tbRunCommand7 As TextBox
+    Public WithEvents cbRunCommand7 As ComboBox
+    Friend WithEvents cbxRunHexSub6 As CheckBox
+    Friend WithEvents tbRunCommandSub6 As TextBox
+    Public WithEvents cbRunCommandSub6 As ComboBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class Start
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cbRun8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRun7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRun6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRun5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRun4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRun3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRun2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbSub8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbSub7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbSub6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbSub5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbSub4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbSub3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbSub2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbSub1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunSubGPO8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunGPO8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunSubGPO7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunGPO7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunSubGPO6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunGPO6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunSubGPO5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunGPO5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunSubGPO4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunGPO4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunSubGPO3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunGPO3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunSubGPO2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunGPO2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunSubGPO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbRunGPO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents tpEthernet As System.Windows.Forms.TabPage
+    Friend WithEvents gbNetworkSetup As System.Windows.Forms.GroupBox
+    Friend WithEvents gbNetworkAdapter As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRefreshNetwork As System.Windows.Forms.Button
+    Friend WithEvents gbGetEth1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnGetEth1 As System.Windows.Forms.Button
+    Friend WithEvents lbIPGetEth1 As System.Windows.Forms.Label
+    Friend WithEvents gbArvigoSetIP As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSetIPArvigo As System.Windows.Forms.Button
+    Friend WithEvents mtbIPArvigoNew As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lbIPArvigoNew As System.Windows.Forms.Label
+    Friend WithEvents gbSetIP As System.Windows.Forms.GroupBox
+    Friend WithEvents gbSetEth1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSetEth1new As System.Windows.Forms.Button
+    Friend WithEvents mtbIPDSPEth1New As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lbIPSetEth1 As System.Windows.Forms.Label
+    Friend WithEvents gbSetxPicoIP As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSetxPicoIP As System.Windows.Forms.Button
+    Friend WithEvents mtbIPxPicoNew As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lbIPxPicoNew As System.Windows.Forms.Label
+    Friend WithEvents gbFindEthernet As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSearchSynora As System.Windows.Forms.Button
+End Class
