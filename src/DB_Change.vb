@@ -24,7 +24,7 @@ Public Class DB_Change
             DBModul.Detach()
             My.Settings.DBPfad = MyOpenFileDialog.FileName
             GlobaleVariabeln.DBPfad = MyOpenFileDialog.FileName
-            My.Settings.SetUserOverride("DBConnectionString", "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" & MyOpenFileDialog.FileName & ";Integrated Security=True;Connect Timeout=30")
+            My.Settings.SetUserOverride("DBConnectionString", My.Settings.DBServer & ";AttachDbFilename=" & MyOpenFileDialog.FileName & ";Connect Timeout=30")
             Start.TextBox6.Text = MyOpenFileDialog.FileName
         End If
 

@@ -174,7 +174,7 @@ Partial Public Class Start
         ' With no resolver, external DTDs and entities in the downloaded XML are not fetched.
         xmlDoc.XmlResolver = Nothing
         Try
-            xmlDoc.LoadXml(GetWebPage("http://www.vendor.example/fileadmin/Produkte/SYNORA/Software/Synora.xml"))
+            xmlDoc.LoadXml(GetWebPage(My.Settings.UpdateAddress))
             ' The server text is "version@download address". Without an "@", or with an unparsable
             ' version, an exception is thrown, and the catch shows the internet-connection
             ' message.

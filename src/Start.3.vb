@@ -109,7 +109,7 @@ Partial Public Class Start
     End Sub
 
 
-    Public Sub Start_Load(sender As Object, e As EventArgs)
+    Public Sub Start_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim workingRectangle = My.Computer.Screen.WorkingArea
         ' The form is shrunk to the working area only when it does not fit. AutoScroll keeps the
         ' controls that fall outside the area reachable.
@@ -168,7 +168,7 @@ Partial Public Class Start
                     ' This override must be set before the adapters read
                     ' My.Settings.DBConnectionString below. Otherwise they would open the file
                     ' stored previously.
-                    My.Settings.SetUserOverride("DBConnectionString", "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" & DBPfad & ";Integrated Security=True;Connect Timeout=15")
+                    My.Settings.SetUserOverride("DBConnectionString", My.Settings.DBServer & ";AttachDbFilename=" & DBPfad & ";Connect Timeout=15")
                 Else
 
                 End If

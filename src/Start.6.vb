@@ -12,7 +12,7 @@ Partial Public Class Start
     ''' ReadExisting so that most of a reply has arrived; anything arriving later raises another
     ''' event and is handled on its own.
     ''' </summary>
-    Private Sub spSynora_DataReceived(sender As Object, e As Ports.SerialDataReceivedEventArgs) Handles spSynora.DataReceived
+    Private Sub spSynora_DataReceived(sender As Object, e As IO.Ports.SerialDataReceivedEventArgs) Handles spSynora.DataReceived
         Dim s As String()
 
         If GlobaleVariabeln.Testmodus = "On" Then

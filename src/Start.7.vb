@@ -98,7 +98,7 @@ Partial Public Class Start
 
     'Button to Refresh Database in "Change Database"
     Public Sub RefreshDB()
-        My.Settings.SetUserOverride("DBConnectionString", "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" + GlobaleVariabeln.DBPfad + ";Integrated Security=True;Connect Timeout=30")
+        My.Settings.SetUserOverride("DBConnectionString", My.Settings.DBServer + ";AttachDbFilename=" + GlobaleVariabeln.DBPfad + ";Connect Timeout=30")
         ' Every adapter gets the new connection string before use. Update writes pending DataSet
         ' edits back before Fill reloads the table.
         GeräteTableAdapter.Connection.ConnectionString = My.Settings.DBConnectionString
@@ -305,7 +305,7 @@ Partial Public Class Start
             DBModul.Detach()
             My.Settings.DBPfad = fd.FileName
             GlobaleVariabeln.DBPfad = fd.FileName
-            My.Settings.SetUserOverride("DBConnectionString", "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" + fd.FileName + ";Integrated Security=True;Connect Timeout=30")
+            My.Settings.SetUserOverride("DBConnectionString", My.Settings.DBServer + ";AttachDbFilename=" + fd.FileName + ";Connect Timeout=30")
             TextBox6.Text = fd.FileName
             ' Running the load handler again refills the form from the newly chosen database.
             Start_Load(Nothing, Nothing)

@@ -74,4 +74,10 @@ Partial Public Class Start
     ''' </summary>
     Public frmUpdate As FWUpdate
 
+    Public Sub New()
+        InitializeComponent()
+        ' The run tab's channel rectangles are drawn once; cbRunAnzChanged shows and hides them.
+        DrawShapes()
+    End Sub
+
 End Class
