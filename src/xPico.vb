@@ -26,10 +26,11 @@ Public Module xPico
         ' closed in WaitForPackets so the next search can bind it again.
         receivePoint = New IPEndPoint(IPAddress.Any, 30718)
         client = New UdpClient(30718)
+        client.EnableBroadcast = True
 
         dataReceived = New Byte() {0, 0, 0, &HF6}
 
-        client.Send(dataReceived, dataReceived.Length, "255.255.255.255", 30718)
+        client.Send(dataReceived, dataReceived.Length, My.Settings.BroadcastAddress, 30718)
         ' Give the devices time to answer
         Thread.Sleep(250)
         WaitForPackets()
@@ -52,16 +53,13 @@ Public Module xPico
         GlobaleVariabeln.IP_UDP(1) = ""
 
         dataAvailable = client.Available
-        ' "/" yields a Double, and assigning it to an Integer rounds half to even. For example,
-        ' with 64 bytes waiting, (64 - 4) / 30 = 2, so the For loop below makes three Receive
-        ' calls (a = 0 to 2).
-        FoundMAC = (dataAvailable - 4) / 30
+        ' Available is all that waits on Windows but only the next datagram on Linux, so each
+        ' datagram read takes the next slot, and FoundMAC ends as the last slot used.
+        FoundMAC = -1
 
-        ' If data is still waiting after FoundMAC + 1 receives, the For loop starts again at slot
-        ' 0 and overwrites the earlier entries. Receive has no timeout here and blocks until a
-        ' datagram arrives.
+        ' Receive has no timeout here and blocks until a datagram arrives.
         Do While dataAvailable > 0
-            For a = 0 To FoundMAC
+            a = FoundMAC + 1
                 dataReceived = client.Receive(receivePoint)
 
                 ' c is False only for the first datagram, so that one gets no MAC parse, and its
@@ -115,7 +113,7 @@ Public Module xPico
                 dataAvailable = client.Available
                 'Following if statement is there to get only the MAC address of the searched DSP
                 c = True
-            Next
+            FoundMAC = a
         Loop
 
         For a = 1 To FoundMAC
@@ -171,6 +169,7 @@ Public Module xPico
 
         receivePoint = New IPEndPoint(IPAddress.Any, 30718)
         client = New UdpClient(30718)
+        client.EnableBroadcast = True
 
         'Set the UDP broadcast Set IP xPICO command
         dataReceived = New Byte(19) {}
@@ -244,7 +243,7 @@ Public Module xPico
         dataReceived(19) = byteInetAddress4
 
         ' Send the UDP broadcast command
-        client.Send(dataReceived, dataReceived.Length, "255.255.255.255", 30718)
+        client.Send(dataReceived, dataReceived.Length, My.Settings.BroadcastAddress, 30718)
 
         ' Wait 250 ms because the xPico needs time to execute the set command
         Thread.Sleep(250)
@@ -352,6 +351,9 @@ Public Module xPico
         remoteIPAddress = IPAddress.Parse(Address.Trim)
         ep = New IPEndPoint(remoteIPAddress, CInt(Port1.Trim))
         tnSocket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
+        ' The reads pass ReceiveBufferSize as their size, which must not exceed inStream; on Linux
+        ' it is 131072 by default, so it is set small here.
+        tnSocket.ReceiveBufferSize = 8192
         ' On failure, tnSocket stays unconnected. The first Send after this throws, which the
         ' callers' Try blocks turn into False or silence.
         Try
