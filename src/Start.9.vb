@@ -291,12 +291,6 @@ L0:
         pbProgressBar.Value = 0
         time = 0
 
-        ' tnSocket is shut down and closed after every set run, so each later run has to work with
-        ' a newly opened socket.
-        tnSocket.Shutdown(Sockets.SocketShutdown.Both)
-        tnSocket.Disconnect(True)
-        tnSocket.Close()
-
 
     End Sub
 

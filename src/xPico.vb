@@ -605,6 +605,8 @@ Public Module xPico
                 ' Wait 1 ms
                 System.Threading.Thread.Sleep(1)
             End If
+            ' Send close command
+            tnSocket.Close()
 
             ' The Function is declared As Object but always returns a Boolean, and False means
             ' some step threw.
