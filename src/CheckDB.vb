@@ -191,30 +191,30 @@ Module CheckDB
                 ' For a Port outside 0 to 3 no start screen box and no stored DeviceNr changes,
                 ' and Index_i keeps its initial 0.
                 Case 0
-                    ' KategorieNr counts from 1 while SelectedIndex counts from 0. For example,
-                    ' KategorieNr 3 selects index 2. The string is turned into a number by VB's
-                    ' implicit conversion before subtracting.
-                    Start.cbKat1.SelectedIndex = drDBCheck(DeviceNr).ItemArray(43).ToString - 1 'Kategory = KategoryNR - 1
+                    ' The category is selected by its Id (cbKatN's value member), not by position:
+                    ' deleted categories leave gaps, so KategorieNr - 1 is not its index.
+                    Start.cbKat1.SelectedValue = drDBCheck(DeviceNr).ItemArray(43)
                     ' This selects the device by its IDGerät, which requires cbDevN to be bound
-                    ' with IDGerät as its value member.
-                    Start.cbDev1.SelectedValue = drDBCheck(DeviceNr).ItemArray(2).ToString
+                    ' with IDGerät as its value member. The Id is passed as the number it is: Mono's
+                    ' lookup does not convert its text to the key's type.
+                    Start.cbDev1.SelectedValue = drDBCheck(DeviceNr).ItemArray(2)
                     Index_i = 0
                     ' The stored row is what lets the next ambiguous lookup on this port skip the
                     ' dialog.
                     Dev1_DeviceNr = DeviceNr
                 Case 1
-                    Start.cbKat2.SelectedIndex = drDBCheck(DeviceNr).ItemArray(43).ToString - 1
-                    Start.cbDev2.SelectedValue = drDBCheck(DeviceNr).ItemArray(2).ToString
+                    Start.cbKat2.SelectedValue = drDBCheck(DeviceNr).ItemArray(43)
+                    Start.cbDev2.SelectedValue = drDBCheck(DeviceNr).ItemArray(2)
                     Index_i = 1
                     Dev2_DeviceNr = DeviceNr
                 Case 2
-                    Start.cbKat3.SelectedIndex = drDBCheck(DeviceNr).ItemArray(43).ToString - 1
-                    Start.cbDev3.SelectedValue = drDBCheck(DeviceNr).ItemArray(2).ToString
+                    Start.cbKat3.SelectedValue = drDBCheck(DeviceNr).ItemArray(43)
+                    Start.cbDev3.SelectedValue = drDBCheck(DeviceNr).ItemArray(2)
                     Index_i = 2
                     Dev3_DeviceNr = DeviceNr
                 Case 3
-                    Start.cbKat4.SelectedIndex = drDBCheck(DeviceNr).ItemArray(43).ToString - 1
-                    Start.cbDev4.SelectedValue = drDBCheck(DeviceNr).ItemArray(2).ToString
+                    Start.cbKat4.SelectedValue = drDBCheck(DeviceNr).ItemArray(43)
+                    Start.cbDev4.SelectedValue = drDBCheck(DeviceNr).ItemArray(2)
                     Index_i = 3
                     Dev4_DeviceNr = DeviceNr
             End Select

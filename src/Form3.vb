@@ -14,4 +14,15 @@ Public Class Form3
 
     End Sub
 
+    ''' <summary>
+    ''' Mono's combo box cells show the stored KategorieNr instead of the DisplayMember; the
+    ''' category column gets the name here, as Windows shows it.
+    ''' </summary>
+    Private Sub GeräteDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles GeräteDataGridView.CellFormatting
+        If e.ColumnIndex = DataGridViewTextBoxColumn2.Index AndAlso TypeOf e.Value Is Integer Then
+            Dim row = SynoraDB.Kategorie.Rows.Find(e.Value)
+            If row IsNot Nothing Then e.Value = row("KategorieName") : e.FormattingApplied = True
+        End If
+    End Sub
+
 End Class

@@ -183,9 +183,16 @@ Partial Public Class Start
                 Me.BefehleTypTableAdapter.Fill(Me.SynoraDB.BefehleTyp)
                 Me.KategorieTableAdapter.Connection.ConnectionString = My.Settings.DBConnectionString
                 Me.KategorieTableAdapter.Fill(Me.SynoraDB.Kategorie)
+                ' The command adapters are filled later (DBModul); they too must read the file
+                ' chosen now, not the one their connection was first made for.
+                Me.BefehleTableAdapter.Connection.ConnectionString = My.Settings.DBConnectionString
+                Me.BefehleNameTableAdapter.Connection.ConnectionString = My.Settings.DBConnectionString
 
                 lbDatabase.Visible = False
                 DBconnected = True
+                ' Another file may use the same device Ids, so Load Database must not take a device
+                ' chosen now for the one whose commands it loaded from the file before.
+                deviceid1_old = 0 : deviceid2_old = 0 : deviceid3_old = 0 : deviceid4_old = 0
 
                 EditDatabaseToolStripMenuItem.Enabled = True
                 btnSave.Enabled = True
@@ -245,6 +252,11 @@ Partial Public Class Start
         cbKat2.SelectedIndex = -1
         cbKat3.SelectedIndex = -1
         cbKat4.SelectedIndex = -1
+        ' Mono clears a bound box's index when its table is refilled without raising
+        ' SelectedIndexChanged, so the -1s above change nothing there; the handlers run here so that,
+        ' as on Windows, no category counts as chosen and the device lists are empty.
+        cbKat1_SelectedIndexChanged(cbKat1, EventArgs.Empty) : cbKat2_SelectedIndexChanged(cbKat2, EventArgs.Empty)
+        cbKat3_SelectedIndexChanged(cbKat3, EventArgs.Empty) : cbKat4_SelectedIndexChanged(cbKat4, EventArgs.Empty)
         Refresh()
 
         cbAnzCh.SelectedIndex = 0
