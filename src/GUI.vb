@@ -432,7 +432,7 @@ Public Module GUI
         LaufnummerBoot = LaufnummerBoot + 1
 
         AddItems("Boot", LaufnummerBoot)
-        If LaufnummerBoot < 10 Then Start.Enabled = True Else Start.btnAddBootCmd.Enabled = False
+        If LaufnummerBoot < 10 Then Start.btnAddBootCmd.Enabled = True Else Start.btnAddBootCmd.Enabled = False
         ' After an add there are at least two rows, so removing is possible again.
         Start.btnRemoveBootCmd.Enabled = True
     End Sub

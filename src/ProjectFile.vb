@@ -275,6 +275,8 @@ Module ProjectFile
             Start.cbLanguage.SelectedIndex = Int(Variablen(9)) - 1
             Start.cbDispRotation.SelectedIndex = Int(Variablen(10)) - 1
             Start.mtbDisplayOffTime.Text = Variablen(11)
+            ' The display type goes first, as choosing it clears the volume values that follow.
+            Start.cbDisplay.SelectedIndex = Int(Variablen(21)) - 1
             Start.mtbMaxVol.Text = Variablen(12)
             Start.mtbMinVol.Text = Variablen(13)
             Start.mtbBootVol.Text = Variablen(14)
@@ -284,7 +286,6 @@ Module ProjectFile
             Start.cbBuzzer.SelectedIndex = Int(Variablen(18)) - 1
             Start.mtbDevNameRS1.Text = Variablen(19)
             Start.mtbDevNameRS2.Text = Variablen(20)
-            Start.cbDisplay.SelectedIndex = Int(Variablen(21)) - 1
             Start.mtbDisplayID.Text = Variablen(22)
 
             'Open New Number of boot codes

@@ -92,6 +92,8 @@ Public Module SerialCommunication
         GUI.AppendComboBoxes(Form.cbRS2Baud, RS2Baudrate - 1)
         GUI.AppendComboBoxes(Form.cbRS2EOL, RS2EOL - 1)
         GUI.AppendComboBoxes(Form.cbRS2Type, RS2Type - 1)
+        ' The display type goes first, as choosing it clears the volume values that follow.
+        GUI.AppendComboBoxes(Form.cbDisplay, DisplayType - 1)
         GUI.AppendMaskedTextBoxes(Form.mtbMaxVol, Volmax)
         GUI.AppendMaskedTextBoxes(Form.mtbMinVol, Volmin)
         ' VolCmd1 and VolCmd2 fill the command boxes only for display type 0 or 1. Type 6 fills
@@ -108,7 +110,6 @@ Public Module SerialCommunication
         GUI.AppendMaskedTextBoxes(Form.mtbBootVol, BootVolumeProzent.ToString())
         GUI.AppendComboBoxes(Form.cbVolSerialPort, VolumePort - 1)
         GUI.AppendComboBoxes(Form.cbBuzzer, Buzzer - 1)
-        GUI.AppendComboBoxes(Form.cbDisplay, DisplayType - 1)
         ' The display ID is shown only for display type 3.
         If DisplayType = 3 Then     'if is WS2812_2809
             GUI.AppendMaskedTextBoxes(Form.mtbDisplayID, DisplayID)

@@ -71,9 +71,8 @@ Partial Public Class Start
                     ' is shown as hex bytes; any other frame is copied as text between "*" and
                     ' "~".
                     If values(positions(PositionValueAnzeiger) + 2) = "[" Then
-                        ' The prefix is the buffer's second character, which is the channel digit
-                        ' when the buffer starts with this frame's "*".
-                        GlobaleVariabeln.TestValues(PositionValueAnzeiger) = values(1) + " "
+                        ' The prefix is the channel digit that follows this frame's "*".
+                        GlobaleVariabeln.TestValues(PositionValueAnzeiger) = values(positions(PositionValueAnzeiger) + 1) + " "
                         For i = positions(PositionValueAnzeiger) + 3 To stopvalues(PositionValueAnzeiger) - 1
                             GlobaleVariabeln.TestValues(PositionValueAnzeiger) = GlobaleVariabeln.TestValues(PositionValueAnzeiger) + values(i)
                         Next

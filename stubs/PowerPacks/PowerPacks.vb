@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks (not to be had here): only the members that
-' Synora calls. A ShapeContainer is a control that draws its rectangle shapes itself.
+' Synora calls. A ShapeContainer is a control that draws its rectangle shapes on its parent.
 Namespace Microsoft.VisualBasic.PowerPacks
 
     Public Enum BackStyle
@@ -11,18 +11,44 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Inherits Control
 
         Public ReadOnly Property Shapes As New ShapeCollection(Me)
+        Private host As Control
 
+        ' The shapes are drawn on the parent's own surface, beneath its child controls, as Power
+        ' Packs shows them. The container itself takes no room: a window over the whole parent
+        ' hides the parent's controls under Mono, whatever its z-order.
         Public Sub New()
-            Dock = DockStyle.Fill
-            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer, True)
-            BackColor = Color.Transparent
+            Size = Size.Empty
         End Sub
 
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If host IsNot Nothing Then
+                RemoveHandler host.Paint, AddressOf PaintShapes
+                host.Invalidate()
+            End If
+            host = Parent
+            If host IsNot Nothing Then
+                AddHandler host.Paint, AddressOf PaintShapes
+                host.Invalidate()
+            End If
+        End Sub
+
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            Redraw()
+        End Sub
+
+        Private Sub PaintShapes(sender As Object, e As PaintEventArgs)
+            If Not Visible Then Return
+            e.Graphics.TranslateTransform(Left, Top)
             For Each shape In Shapes.Items
                 If shape.Visible Then shape.Draw(e.Graphics)
             Next
+            e.Graphics.ResetTransform()
+        End Sub
+
+        Friend Sub Redraw()
+            If host IsNot Nothing Then host.Invalidate()
         End Sub
     End Class
 
@@ -122,7 +148,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Property
 
         Private Sub Changed()
-            If _parent IsNot Nothing Then _parent.Invalidate()
+            If _parent IsNot Nothing Then _parent.Redraw()
         End Sub
 
         Friend Sub Draw(g As Graphics)
