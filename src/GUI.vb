@@ -36,10 +36,11 @@ Public Module GUI
     Public Sub VisibleComboBox(ByVal CB As System.Windows.Forms.ComboBox, ByVal State As Boolean)
         ' Off the UI thread the method re-enters itself through Invoke, which waits until the UI
         ' thread has run it. On that second pass InvokeRequired is False, and the property is set
-        ' directly. Every helper in this module has this two-pass shape.
-        If (CB.InvokeRequired) Then
+        ' directly. Every helper in this module has this two-pass shape. A hidden box may have no
+        ' window yet, and Mono then answers False for it, so its form is asked as well.
+        If (CB.InvokeRequired Or CB.FindForm().InvokeRequired) Then
             Dim d As New VisibleComboBoxDelegate(AddressOf VisibleComboBox)
-            CB.Invoke(d, New Object() {CB, State})
+            CB.FindForm().Invoke(d, New Object() {CB, State})
         Else
             CB.Visible = State
         End If

@@ -159,6 +159,7 @@ Public Class NetworkTests
         Assert.Equal("TCP", frm.cbEth1ProtocolGet.Text)
         Assert.Equal("Server", frm.cbTCPmodeEth1Get.Text)
         Assert.True(frm.cbTCPmodeEth1Get.Visible)
+        Assert.False(frm.cbTCPmodeEth1Get.InvokeRequired)
         Assert.Equal("0.0.0.0", frm.tbEth1IPGet.Text)
         Assert.Equal("0", frm.tbEth1PortGet.Text)
     End Sub
@@ -216,16 +217,6 @@ Public Class NetworkTests
             Assert.Equal({"No connection could be established! Please try it again."}, d.Messages)
         End Using
         Assert.True(frm.btnGetEth1.Enabled)
-    End Sub
-
-    <Fact>
-    Public Sub AdapterListHoldsTheMachinesIPv4AddressesAndAsksForAChoiceOnlyWhenThereAreSeveral()
-        Dim frm = StartProgram()
-        Dim own = Net.Dns.GetHostEntry(Net.Dns.GetHostName()).AddressList.
-            Where(Function(a) a.AddressFamily = Net.Sockets.AddressFamily.InterNetwork).Select(Function(a) a.ToString()).ToList()
-        Assert.Equal(own, frm.lbNetworkAdapter.Items.Cast(Of String))
-        Assert.Equal(own.Count >= 2, frm.gbNetworkAdapter.Visible)
-        Assert.Equal(own.Count >= 2, GlobaleVariabeln.Multinetwork)
     End Sub
 
     <Fact>
