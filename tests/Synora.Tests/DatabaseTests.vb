@@ -239,11 +239,17 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub ViewCategoriesAndDevicesListsEachDeviceWithItsCategoryName()
-        Dim frm = OpenWith(db.NewDatabase(AddressOf Catalogue))
+        Dim file = db.NewDatabase(AddressOf Catalogue)
+        Dim frm = OpenWith(file)
         frm.ViewCategoriesAndDevicesToolStripMenuItem.PerformClick()
-        Dim rows = Synora.My.MyProject.Forms.Form3.GeräteDataGridView.Rows.Cast(Of DataGridViewRow)().Select(
+        Dim f3 = Synora.My.MyProject.Forms.Form3
+        Dim rows = f3.GeräteDataGridView.Rows.Cast(Of DataGridViewRow)().Select(
             Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.FormattedValue))))
         Assert.Equal({"Beamer Sony VPL-2", "Beamer Epson EB-1", "Audio Denon AVR-3"}, rows)
+        ' The navigator's save writes an edited device back through the TableAdapterManager.
+        f3.GeräteDataGridView.Rows(1).Cells(f3.DataGridViewTextBoxColumn3.Index).Value = "Epson Corp"
+        f3.GeräteBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("Epson Corp", Scalar(file, "SELECT Hersteller FROM Geräte WHERE Id = @p0", 2))
     End Sub
 
     <Fact>
