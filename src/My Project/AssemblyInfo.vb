@@ -12,7 +12,7 @@ Imports System.Runtime.InteropServices
 <Assembly: AssemblyDescription("Configuration of the Synora controller")>
 <Assembly: AssemblyCompany("")>
 <Assembly: AssemblyProduct("Synora")>
-<Assembly: AssemblyCopyright("Copyright ©  2026")>
+<Assembly: AssemblyCopyright("Copyright ©  2021")>
 <Assembly: AssemblyTrademark("")>
 
 <Assembly: ComVisible(False)>
@@ -24,7 +24,7 @@ Imports System.Runtime.InteropServices
 '      Build Number
 '      Revision
 '
-<Assembly: AssemblyVersion("1.0.0.0")>
-<Assembly: AssemblyFileVersion("1.0.0.0")>
+<Assembly: AssemblyVersion("1.4.4.0")>
+<Assembly: AssemblyFileVersion("1.4.4.0")>
 
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Synora.Tests")>

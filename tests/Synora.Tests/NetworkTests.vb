@@ -241,7 +241,7 @@ Public Class NetworkTests
     <Fact>
     Public Sub UpdateCheckSaysUpToDateOrOffersTheDownload()
         Dim port = FreePort()
-        StartStub("UpdateServerStub.exe", port & " 1.0.0.0", "serving")
+        StartStub("UpdateServerStub.exe", port & " 1.4.4.0", "serving")
         Dim frm = StartProgram(port)
         Using d As New Dialogs() With {.Answer = DialogResult.No}
             frm.CheckForSWUpdateToolStripMenuItem.PerformClick()
@@ -249,7 +249,7 @@ Public Class NetworkTests
         End Using
 
         Dim newer = FreePort()
-        StartStub("UpdateServerStub.exe", newer & " 1.0.1.0", "serving")
+        StartStub("UpdateServerStub.exe", newer & " 1.4.5.0", "serving")
         Synora.My.MySettings.Default("UpdateAddress") = "http://127.0.0.1:" & newer & "/Synora.xml"
         frm.AboutToolStripMenuItem.PerformClick()
         Application.DoEvents()
