@@ -84,15 +84,8 @@ Public Class DatabaseTests
     ''' fresh start), then Database -> Select Database with the given file.
     ''' </summary>
     Private Function OpenWith(file As String) As Start
-        Synora.My.MyProject.Forms.Start = Nothing
-        Synora.My.MySettings.Default("DBPfad") = ""
-        LaufnummerBoot = 1 : LaufnummerShtd = 1 : LaufnummerRun = 1
-        EditBoot = False : EditShutdown = False : EditRunning = False
         Fresh()
-        canvasRun = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
-        Dim frm = Synora.My.MyProject.Forms.Start
-        frm.Show()
-        Application.DoEvents()
+        Dim frm = ConfigWindow.Open()
         d.FileName = file
         frm.SettingsToolStripMenuItem.PerformClick()
         d.FileName = Nothing
