@@ -15,6 +15,17 @@ Friend Module ConfigWindow
         Return frm
     End Function
 
+    ''' <summary>Waits, with the window's messages handled, until the worker's job is done.</summary>
+    Sub WaitFor(worker As ComponentModel.BackgroundWorker)
+        Dim until = DateTime.Now.AddSeconds(30)
+        Do While worker.IsBusy AndAlso DateTime.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.False(worker.IsBusy, "the worker did not finish")
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Closes the window and leaves the shared state as a fresh start has it.</summary>
     Sub Close(frm As Start)
         frm.Close()

@@ -9,19 +9,12 @@ Public Class NetworkTests
 
     Private ReadOnly Stubs As New List(Of Process)
 
-    ' Starts the program as My.Application does, with every address pointed at this machine
-    ' before anything can send and no database chosen (these jobs need none; a start message
-    ' can't hang the test), and opens the Ethernet page.
+    ' Opens the main window with every address pointed at this machine before anything can send
+    ' (these jobs need no database), and opens the Ethernet page.
     Private Shared Function StartProgram(Optional updatePort As Integer = 1) As Synora.Start
         Synora.My.MySettings.Default("BroadcastAddress") = "127.255.255.255"
         Synora.My.MySettings.Default("UpdateAddress") = "http://127.0.0.1:" & updatePort & "/Synora.xml"
-        Synora.My.MySettings.Default("DBPfad") = ""
-        Dim create = GetType(Synora.My.MyApplication).GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        create.Invoke(New Synora.My.MyApplication(), Nothing)
-        Dim frm = Synora.My.MyProject.Forms.Start
-        Using New Dialogs()
-            frm.Show()
-        End Using
+        Dim frm = ConfigWindow.Open()
         frm.tcSynora.SelectedTab = frm.tpEthernet
         Application.DoEvents()
         Return frm
@@ -94,13 +87,7 @@ Public Class NetworkTests
         Finally
             Threading.SynchronizationContext.SetSynchronizationContext(own)
         End Try
-        Dim until = DateTime.Now.AddSeconds(30)
-        Do While worker.IsBusy AndAlso DateTime.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Assert.False(worker.IsBusy, button.Name & " did not finish")
-        Application.DoEvents()
+        ConfigWindow.WaitFor(worker)
         Assert.Empty(context.Errors)
     End Sub
 

@@ -249,11 +249,7 @@ Public Class SerialTests
             frm.mtbDevNameRS1.Text = "Beamer" : frm.cbDispRotation.SelectedIndex = 1 : frm.cbBuzzer.SelectedIndex = 1
             frm.cbAutoShutdownTime.SelectedIndex = 2
             frm.btnSendIdle.PerformClick()
-            Dim until = Now.AddSeconds(20)
-            Do While frm.BWSendInfo.IsBusy And Now < until
-                Application.DoEvents() : Threading.Thread.Sleep(20)
-            Loop
-            Application.DoEvents()
+            ConfigWindow.WaitFor(frm.BWSendInfo)
             ' 50 % between 20 and 80 goes out as 50; the display ID follows the display type.
             Assert.Equal({"#aHello", "#bWorld", "#c2", "#e30", "#d5", "#w3", "#x12", "#l80", "#m20", "#t1", "#n", "#o", "#A2",
                           "#pBeamer", "#q", "#y", "#z", "#r2", "#s50", "#v2", "#D3", "#="}, port.Lines())
@@ -377,11 +373,7 @@ Public Class SerialTests
             Dim running = {"Running", "1", "aCam1", "b", "c", "d", "e", "f", "g", "h", "?11,1,I,N,1,", "", "", "", "", "", "", "", "?i0,0,", "", "", "", "", "", "", "", "q150", "r1"}
             port.Receive(String.Join(vbCrLf, info), String.Join(vbCrLf, {"Boot", "2", "*11,1,P,W,R,5", "*25,3,0"}),
                          String.Join(vbCrLf, running), String.Join(vbCrLf, {"Shutdown", "1", "!12,1,O,F,F,30"}))
-            until = Now.AddSeconds(10)
-            Do While frm.BWGetAllCmd.IsBusy And Now < until
-                Application.DoEvents() : Threading.Thread.Sleep(20)
-            Loop
-            Application.DoEvents()
+            ConfigWindow.WaitFor(frm.BWGetAllCmd)
             Assert.Equal({"#]", "*]", "?]", "!]"}, port.Lines())
             Assert.Equal({"Hello", "PWR", "IN1", "OFF"}, {frm.mtbIdleText1.Text, frm.tbBootCommand1.Text, frm.tbRunCommand1.Text, frm.tbShtdCommand1.Text})
             Assert.Equal(2, LaufnummerBoot)
