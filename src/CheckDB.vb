@@ -121,31 +121,31 @@ Module CheckDB
                 Next
                 ' Each port remembers whether it already resolved a device and which row was
                 ' chosen. A repeated ambiguous command on the same port then reuses that row
-                ' instead of asking again.
+                ' instead of asking again, provided the row still belongs to the port's device.
                 Select Case Port
                     Case 0
-                        If Dev1_selected = True Then
+                        If Dev1_selected = True AndAlso RowMatchesDevice(drDBCheck, Dev1_DeviceNr, Start.cbDev1.SelectedValue) Then
                             Dev_already_selected = True
                             DeviceNr = Dev1_DeviceNr
                         End If
                         DBcheckItem.lbPortName.Text = "RS-Port 1"
                         Dev1_selected = True
                     Case 1
-                        If Dev2_selected = True Then
+                        If Dev2_selected = True AndAlso RowMatchesDevice(drDBCheck, Dev2_DeviceNr, Start.cbDev2.SelectedValue) Then
                             Dev_already_selected = True
                             DeviceNr = Dev2_DeviceNr
                         End If
                         DBcheckItem.lbPortName.Text = "RS-Port 2"
                         Dev2_selected = True
                     Case 2
-                        If Dev3_selected = True Then
+                        If Dev3_selected = True AndAlso RowMatchesDevice(drDBCheck, Dev3_DeviceNr, Start.cbDev3.SelectedValue) Then
                             Dev_already_selected = True
                             DeviceNr = Dev3_DeviceNr
                         End If
                         DBcheckItem.lbPortName.Text = "Ethernet Port 1"
                         Dev3_selected = True
                     Case 3
-                        If Dev4_selected = True Then
+                        If Dev4_selected = True AndAlso RowMatchesDevice(drDBCheck, Dev4_DeviceNr, Start.cbDev4.SelectedValue) Then
                             Dev_already_selected = True
                             DeviceNr = Dev4_DeviceNr
                         End If
@@ -353,7 +353,7 @@ Module CheckDB
         drDBCheck = dtDBCheck.Select
         If drDBCheck.Length = 0 Then
             MsgBox("Couldn't find Command in Database!")
-            CheckBoot = " "
+            CheckBoot = -1
         Else
             ' The candidate list is only filled when several devices share the command. The dialog
             ' below is shown in every case.
@@ -652,6 +652,11 @@ Module CheckDB
 
         End If
 
+    End Function
+
+    Private Function RowMatchesDevice(ByVal rows() As DataRow, ByVal row As Integer, ByVal device As Object) As Boolean
+        Return device IsNot Nothing AndAlso row >= 0 AndAlso row < rows.Length AndAlso
+            rows(row).ItemArray(2).ToString = device.ToString
     End Function
 
 End Module

@@ -330,7 +330,11 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub CheckCommandsFromDBFindsTheDevicesAndAsksWhereSeveralMatch()
-        Dim frm = OpenWith(db.NewDatabase(AddressOf Catalogue))
+        Dim frm = OpenWith(db.NewDatabase(
+            Sub(con)
+                Catalogue(con)
+                Device(con, 4, 3, "Yamaha", "RX-1", 0, "Input", "SOURCE 30")
+            End Sub))
         frm.tcSynora.SelectedTab = frm.tpBoot
         frm.cbBoot1.SelectedIndex = 0
         frm.tbBootCommand1.Text = "PWR OFF"
@@ -354,6 +358,15 @@ Public Class DatabaseTests
         Assert.Equal("Power off", frm.cbRunCommand1.Text)
         Assert.Equal("Volume up", frm.cbShtdCommand1.Text)
         Assert.False(frm.cbxBootHex1.Checked)
+
+        ' Another command that several devices share asks again for port 1: the earlier choice's
+        ' place in the other list is not taken over.
+        frm.tbBootCommand1.Text = "SOURCE 30"
+        Using choice As New DeviceChoice("Epson EB-1")
+            frm.btnMainCheckfromDB.PerformClick()
+            Assert.Equal({"Epson EB-1", "Yamaha RX-1"}, choice.Shown)
+        End Using
+        Assert.Equal("Epson EB-1", frm.cbDev1.Text)
     End Sub
 
     <Fact>
