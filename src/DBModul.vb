@@ -51,7 +51,7 @@ Module DBModul
 			.DataSource = ds.Tables("Geräte")
 			.DisplayMember = "fullname"
 			.ValueMember = "Id"
-			.SelectedValue = "Id"
+			If .Items.Count > 0 Then .SelectedIndex = 0
 		End With
 
 	End Sub
@@ -79,7 +79,7 @@ Module DBModul
 			.DataSource = ds.Tables("Geräte")
 			.DisplayMember = "fullname"
 			.ValueMember = "Id"
-			.SelectedValue = "Id"
+			If .Items.Count > 0 Then .SelectedIndex = 0
 		End With
 
 	End Sub
@@ -107,7 +107,7 @@ Module DBModul
 			.DataSource = ds.Tables("Geräte")
 			.DisplayMember = "fullname"
 			.ValueMember = "Id"
-			.SelectedValue = "Id"
+			If .Items.Count > 0 Then .SelectedIndex = 0
 		End With
 
 	End Sub
@@ -135,7 +135,7 @@ Module DBModul
 			.DataSource = ds.Tables("Geräte")
 			.DisplayMember = "fullname"
 			.ValueMember = "Id"
-			.SelectedValue = "Id"
+			If .Items.Count > 0 Then .SelectedIndex = 0
 		End With
 
 	End Sub
@@ -781,7 +781,7 @@ Module DBModul
 		cb.Items.Clear()
 		For c As Integer = 0 To 19 Step 1
 			If Device2Cmd(c) <> "" Then
-				Start.cbCmdDev2.Items.Insert(c, Device2Cmd(c))
+				cb.Items.Insert(c, Device2Cmd(c))
 			Else
 				c = 19
 			End If
@@ -1288,7 +1288,7 @@ Module DBModul
 		' Any exception, including a device without a Befehle row, is caught and dropped. The text
 		' boxes then keep their earlier text, or the text set before the failing field.
 		Try
-			With Form5.SynoraDB.Befehle.FindByIDGerät(Value)
+			With Start.SynoraDB.Befehle.FindByIDGerät(Value)
 
 				If Not .IsBefehl1Null Then
 					Form5.tbCmd1.Text = .Befehl1
