@@ -67,7 +67,7 @@ Module DBModulTest
             .DisplayMember = "Typ"
             ' SelectedValue is the device Id, the value the command load and save routines take.
             .ValueMember = "Id"
-            .SelectedValue = "Id"
+            If .Items.Count > 0 Then .SelectedIndex = 0
         End With
 
     End Sub
@@ -549,12 +549,12 @@ Module DBModulTest
                 da.Update(Form5.SynoraDB.Befehle)
 
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -713,11 +713,11 @@ Module DBModulTest
                 da.Update(Form5.SynoraDB.BefehleName)
 
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -763,12 +763,12 @@ Module DBModulTest
                 da.Update(Form5.SynoraDB.BefehleTyp)
 
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -830,7 +830,7 @@ Module DBModulTest
             ' SelectedValue is the device Id, used for loading that device's command names and
             ' strings.
             .ValueMember = "Id"
-            .SelectedValue = "Id"
+            If .Items.Count > 0 Then .SelectedIndex = 0
         End With
 
     End Sub
@@ -859,7 +859,7 @@ Module DBModulTest
             .DataSource = ds.Tables("Geräte")
             .DisplayMember = "fullname"
             .ValueMember = "Id"
-            .SelectedValue = "Id"
+            If .Items.Count > 0 Then .SelectedIndex = 0
         End With
 
     End Sub
@@ -881,7 +881,7 @@ Module DBModulTest
         ' this module.
         Verbindung.Open()
 
-
+        Try
         cmd.Connection = Verbindung
 
         ' Each DELETE runs and commits on its own, with no transaction. If a later statement
@@ -904,7 +904,10 @@ Module DBModulTest
 
         cmd.CommandText = "DELETE FROM BefehleTyp WHERE IdGerät=@Id"
         cmd.ExecuteNonQuery()
-
+        Finally
+            Verbindung.Close()
+            Verbindung.Dispose()
+        End Try
     End Sub
 
 
