@@ -17,6 +17,16 @@ Public Class FWUpdate
     ''' </summary>
     Private Running As Boolean
 
+    ''' <summary>
+    ''' The shell started by the last update click.
+    ''' </summary>
+    Private UpdateProcess As Process
+
+    ''' <summary>
+    ''' Set when avrdude reports a line containing "failed" during the current update.
+    ''' </summary>
+    Private FlashFailed As Boolean
+
     Private Sub Test1()
 
         Dim process As New Process()
@@ -107,7 +117,7 @@ Public Class FWUpdate
         GlobaleVariabeln.time = 0
         Timer1.Start()
         ' The close button stays hidden while flashing and only returns in Sync_Output once a
-        ' final line has been seen.
+        ' final line has been seen or the shell has ended.
         ControlBox = False
 
         Dim TextBox5 As String = Nothing
@@ -137,7 +147,9 @@ Public Class FWUpdate
         p.BeginErrorReadLine()
 
         '' Importing / Sending the Data to the Programm
-        Dim programdir = IO.Directory.GetCurrentDirectory
+        Dim programdir = Application.StartupPath
+        UpdateProcess = p
+        FlashFailed = False
         ' These text boxes are hidden and only mirror the values used for the commands.
         tbProgramDir.Text = programdir
         tbFWDir.Text = FWpath
@@ -149,8 +161,9 @@ Public Class FWUpdate
         ' written first.
         p.StandardInput.WriteLine(FWdisk)
         Threading.Thread.Sleep(200)
-        p.StandardInput.WriteLine("cd " & FWpath)
+        p.StandardInput.WriteLine("cd """ & FWpath & """")
 
+        Try
         If Start.spSynora.IsOpen Then
         Else
             Start.spSynora.Open()
@@ -167,11 +180,20 @@ Public Class FWUpdate
         Threading.Thread.Sleep(200)
         Start.spSynora.DtrEnable = False
         Start.spSynora.Close()
+        Catch ex As Exception
+            Dim message = MsgBox("COM-Port could not be opened. Please reconnect the SYNORA to your computer and try it again.", MsgBoxStyle.Exclamation, "COM-Port couldn't be opened!")
+            p.StandardInput.WriteLine("exit")
+            ControlBox = True
+            Timer1.Stop()
+            pbProgressBar.Value = 0
+            Return
+        End Try
 
         ' avrdude targets the ATmega2560 (-p m2560) over the STK500v2 protocol, prints verbose
         ' output (-v) and skips the read-back verify (-V). FWname is a bare file name, so it
         ' resolves only because the shell was moved into FWpath just before.
         p.StandardInput.WriteLine("""" & programdir & "\Resources\avrdude.exe"" % avrdude -p m2560 -c stk500v2 -v -V -P " & GlobaleVariabeln.COMPort & " -U flash:w:""" & FWname & """")
+        p.StandardInput.WriteLine("exit")
 
     End Sub
 
@@ -187,11 +209,13 @@ Public Class FWUpdate
         Dim done As String = "done."
         Dim noavrdude As String = "can't open device"
 
-        ' e.Data is Nothing when a redirected stream closes, so such calls do nothing.
+        ' e.Data is Nothing when a redirected stream closes, so such calls only restore the window.
         If Not (text Is Nothing) Then
-            ' Lines without any of the three markers are only shown. A line containing "done."
-            ' counts as success, and "timeout" or "can't open device" count as failure.
+            ' Lines without any of the three markers are only shown, and one containing "failed" is
+            ' remembered. A line containing "done." counts as success unless such a line came
+            ' before, and "timeout" or "can't open device" count as failure.
             If text.Contains(timeout) = False And text.Contains(done) = False And text.Contains(noavrdude) = False Then
+                If text.Contains("failed") Then FlashFailed = True
                 TextBox1.AppendText([text] + Environment.NewLine)
                 TextBox1.ScrollToCaret()
             Else
@@ -201,7 +225,9 @@ Public Class FWUpdate
                     If text.Contains(noavrdude) = True Then
                         Dim message = MsgBox("COM-Port could not be opened. Please reconnect the SYNORA to your computer and try it again.", MsgBoxStyle.Exclamation, "COM-Port couldn't be opened!")
                     Else
-                        If text.Contains(done) = True Then
+                        If text.Contains(done) = True And FlashFailed Then
+                            Dim message = MsgBox("The new firmware could not be flashed. Please check the output and try it again.", MsgBoxStyle.Exclamation, "SYNORA could not be flashed!")
+                        ElseIf text.Contains(done) = True Then
                             Dim message = MsgBox("The new firmware has been successfully flashed.", MsgBoxStyle.Information, "SYNORA successfully flashed.")
                         End If
                     End If
@@ -215,7 +241,7 @@ Public Class FWUpdate
 
             If Not Running Then      '' If the Programm is not Running
                 For Each clsProcess As Process In Process.GetProcesses   '' Kill all child processes
-                    If clsProcess.ProcessName = "cmd" Or clsProcess.ProcessName = "avrdude" Then
+                    If (clsProcess.ProcessName = "cmd" AndAlso UpdateProcess IsNot Nothing AndAlso clsProcess.Id = UpdateProcess.Id) Or clsProcess.ProcessName = "avrdude" Then
                         Try
                             ' Kill errors are ignored so a process that has already exited does
                             ' not stop the loop.
@@ -230,6 +256,10 @@ Public Class FWUpdate
                 pbProgressBar.Value = 0
 
             End If
+        Else
+            ControlBox = True
+            Timer1.Stop()
+            pbProgressBar.Value = 0
         End If
         Running = True
     End Sub
@@ -322,7 +352,9 @@ Public Class FWUpdate
         p.BeginErrorReadLine()
 
         '' Importing / Sending the Data to the Programm
-        Dim programdir = IO.Directory.GetCurrentDirectory
+        Dim programdir = Application.StartupPath
+        UpdateProcess = p
+        FlashFailed = False
         tbEEPROMProgramDir.Text = programdir
         tbEEPROMDir.Text = EEPROMpath
         tbEEPROMdisk.Text = EEPROMdisk
@@ -331,7 +363,7 @@ Public Class FWUpdate
         Threading.Thread.Sleep(200)
         p.StandardInput.WriteLine(EEPROMdisk)
         Threading.Thread.Sleep(200)
-        p.StandardInput.WriteLine("cd " & EEPROMpath)
+        p.StandardInput.WriteLine("cd """ & EEPROMpath & """")
 
         If Start.spSynora.IsOpen Then
         Else
@@ -349,6 +381,7 @@ Public Class FWUpdate
         Start.spSynora.Close()
 
         p.StandardInput.WriteLine("""" & programdir & "\Resources\avrdude.exe"" % avrdude -p m2560 -c stk500v2 -v -V -P " & GlobaleVariabeln.COMPort & " -U eeprom:w:""" & EEPROMname & """")
+        p.StandardInput.WriteLine("exit")
 
 
     End Sub
