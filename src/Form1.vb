@@ -68,7 +68,8 @@ Public Class Form1
             Try
                 Me.KategorieTableAdapter.Update(Me.SynoraDB.Kategorie)
             Catch ex As Exception
-
+                newKategorieRow.RejectChanges()
+                MsgBox("Category could not be saved: " & ex.Message)
             End Try
 
         End If
@@ -129,13 +130,16 @@ Public Class Form1
         Else
             DeleteConn.ConnectionString = My.Settings.DBConnectionString
             DeleteConn.Open()
-
-            SqlCmdSearch.Connection = DeleteConn
-            ' Deletion is by name rather than by Id, which relies on the uniqueness kept by
-            ' SaveKategorie.
-            SqlCmdSearch.CommandText = "DELETE FROM Kategorie WHERE KategorieName= @KN"
-            SqlCmdSearch.Parameters.Add(New SqlParameter("@KN", cbKategorie.Text))
-            SqlCmdSearch.ExecuteNonQuery()
+            Try
+                SqlCmdSearch.Connection = DeleteConn
+                ' Deletion is by name rather than by Id, which relies on the uniqueness kept by
+                ' SaveKategorie.
+                SqlCmdSearch.CommandText = "DELETE FROM Kategorie WHERE KategorieName= @KN"
+                SqlCmdSearch.Parameters.Add(New SqlParameter("@KN", cbKategorie.Text))
+                SqlCmdSearch.ExecuteNonQuery()
+            Finally
+                DeleteConn.Dispose()
+            End Try
 
             ' Refilling keeps the duplicate-name check in SaveKategorie in step with the database
             ' after a delete.
