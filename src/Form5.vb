@@ -71,19 +71,20 @@ Public Class Form5
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
     If CheckTB() Then
-        ' If any save throws, the later saves are skipped and no status appears, yet the form
-        ' still leaves edit mode below.
+        ' If any save throws, the later saves are skipped, the error is shown and the form
+        ' stays in edit mode.
         Try
             DBModulTest.SaveCmd(cbTyp.SelectedValue)
             DBModulTest.SaveCmdName(cbTyp.SelectedValue)
             DBModulTest.SaveCmdType(cbTyp.SelectedValue)
             lbDBstate.Text = "Device has been saved!"
             Timer1.Enabled = True
+            StartState()
 
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
-            StartState()
     Else
             MsgBox("Command Name and Command Field needs both a value or need to be empty!")
     End If
