@@ -63,7 +63,7 @@ Partial Class Form6
         '
         'cbKatDev1
         '
-        Me.cbKatDev1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.GeräteBindingSource, "KategorieNr", True))
+        Me.cbKatDev1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.GeräteBindingSource, "KategorieNr", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.cbKatDev1.DataSource = Me.KategorieBindingSourceDev1
         Me.cbKatDev1.DisplayMember = "KategorieName"
         Me.cbKatDev1.FormattingEnabled = True
@@ -107,7 +107,7 @@ Partial Class Form6
         '
         'cbKatDev2
         '
-        Me.cbKatDev2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.GeräteBindingSource, "KategorieNr", True))
+        Me.cbKatDev2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.GeräteBindingSource, "KategorieNr", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.cbKatDev2.DataSource = Me.KategorieBindingSourceDev2
         Me.cbKatDev2.DisplayMember = "KategorieName"
         Me.cbKatDev2.FormattingEnabled = True
