@@ -13,6 +13,7 @@ Public Class Form6
         Try
             DBModulTest.LoadDevice1Combobox(id)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -23,6 +24,7 @@ Public Class Form6
         Try
             DBModulTest.LoadDevice2Combobox(id)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
