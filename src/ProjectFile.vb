@@ -135,7 +135,7 @@ Module ProjectFile
                 End If
             Else
                 ' An inactive sub entry is the single field "0". On load, a row with fewer than
-                ' two fields is skipped and its controls keep their current state.
+                ' two fields clears the active checkbox and its other controls keep their state.
                 Inhalt = Inhalt & "0" & Chr(13) '0
             End If
         Next
@@ -443,6 +443,7 @@ Module ProjectFile
                 ' An inactive entry is stored as "0" and splits into a single field.
                 If Trennzeichen.Length < 2 Then
                     'aktiv=0 und raus
+                    AppendCheckBoxes(cbxCmdActive, False)
                 Else
                     If Trennzeichen.Length > 1 Then
                         Boot(Laufnummer) = Trennzeichen(0)
