@@ -132,13 +132,16 @@ Public Module SerialCommunication
 
 
         ' Fields 33 onward are read inside this Try. If the reply lacks them or one is malformed,
-        ' the catch unticks the three Rx boxes, disables the media-control group and stores "1"
-        ' for each ActivateRx, which SendRSSettings then writes back. Controls filled before the
-        ' failing field keep their new values.
+        ' the catch disables the media-control group. If the three Rx fields were not all read,
+        ' it also unticks the three Rx boxes and stores "1" for each ActivateRx, which
+        ' SendRSSettings then writes back; otherwise the boxes follow the values read. Controls
+        ' filled before the failing field keep their new values.
+        Dim rxRead As Boolean = False
         Try
             ActivateRx1 = RxInfoValues(33).Substring(1)
             ActivateRx2 = RxInfoValues(34).Substring(1)
             ActivateRx3 = RxInfoValues(35).Substring(1)
+            rxRead = True
             VolLinLog = RxInfoValues(36).Substring(1)
             GUI.AppendComboBoxes(Form.cbVolLinLog, VolLinLog - 1)
 
@@ -233,13 +236,19 @@ Public Module SerialCommunication
             End If
 
         Catch ex As Exception
-            GUI.AppendCheckBoxes(Form.cbxActiveRx1, False)
-            GUI.AppendCheckBoxes(Form.cbxActiveRx2, False)
-            GUI.AppendCheckBoxes(Form.cbxActiveRx3, False)
             GUI.EnableDisableGroupBox(Form.gbMediaControl, Form, False)
-            ActivateRx1 = "1"
-            ActivateRx2 = "1"
-            ActivateRx3 = "1"
+            If rxRead Then
+                GUI.AppendCheckBoxes(Form.cbxActiveRx1, ActivateRx1 = "2")
+                GUI.AppendCheckBoxes(Form.cbxActiveRx2, ActivateRx2 = "2")
+                GUI.AppendCheckBoxes(Form.cbxActiveRx3, ActivateRx3 = "2")
+            Else
+                GUI.AppendCheckBoxes(Form.cbxActiveRx1, False)
+                GUI.AppendCheckBoxes(Form.cbxActiveRx2, False)
+                GUI.AppendCheckBoxes(Form.cbxActiveRx3, False)
+                ActivateRx1 = "1"
+                ActivateRx2 = "1"
+                ActivateRx3 = "1"
+            End If
         End Try
     End Sub
 
@@ -921,8 +930,8 @@ Public Module SerialCommunication
     End Sub
     ''' <summary>
     ''' Turns "0x0A 0xFF" into three-digit decimal groups joined with no separator, giving "010255".
-    ''' Text that is not hex, or more than 41 values, ends the loop in the empty catch, and the
-    ''' groups converted so far are still returned.
+    ''' Text that is not hex clears SendOK, so the send stops. More than 41 values ends the loop in
+    ''' the empty catch, and the groups converted so far are still returned.
     ''' </summary>
     Public Function HexToDec(Value As String) As String
         Dim HEXString As String
@@ -930,7 +939,7 @@ Public Module SerialCommunication
         Dim DezimalValue(40) As String
         HEXString = Value
         HEXString = HEXString.Replace("0x", "")
-        HEXStringSplit = HEXString.Split(" ")
+        HEXStringSplit = HEXString.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
 
         Try
             For i = 0 To HEXStringSplit.Count - 1
@@ -945,6 +954,8 @@ Public Module SerialCommunication
                     DezimalValue(i) = "0" & DezimalValue(i)
                 End If
             Next
+        Catch ex As FormatException
+            SendOK = False
         Catch ex As Exception
 
         End Try

@@ -114,6 +114,11 @@ Public Class SerialTests
             Assert.True(frm.cbIncDecHex.Checked)
             Assert.Equal({"0x01 0x02 ", "0x0A 0xFF ", "50"}, {frm.tbVolCmdPart1.Text, frm.tbVolCmdPart2.Text, frm.mtbBootVol.Text})
 
+            ' A reply that lacks only its last field keeps the Rx settings that it holds.
+            Reply(RxInfoValues, RxInfoValues.Take(39).ToArray())
+            SaveIncommingInfoValues(frm)
+            Assert.Equal({"2", "1", "2"}, {ActivateRx1, ActivateRx2, ActivateRx3})
+
             ' An older reply without the fields from 33 on turns remote control off.
             Reply(RxInfoValues, RxInfoValues.Take(33).ToArray())
             SaveIncommingInfoValues(frm)
@@ -302,8 +307,12 @@ Public Class SerialTests
             Assert.Equal({"?1110000IN1", "?i220000001", "?aCam1", "?2640000", "?j00", "?bLight"},
                          {RunCmdString(1), RunSubCmdString(1), RunCHNameString(1), RunCmdString(2), RunSubCmdString(2), RunCHNameString(2)})
             Assert.Equal(1, AnzSubRun)
-            ' Hex that does not parse ends the conversion there.
-            Assert.Equal("010", HexToDec("0x0A 0xZZ 0x01"))
+            ' Hex that does not parse stops the send.
+            frm.tcSynora.SelectedTab = frm.tpBoot
+            boot("tbBootCommand2").Text = "0x0A 0xZZ"
+            SendOK = True
+            frm.SaveBootBeforeSend()
+            Assert.False(SendOK)
         Finally
             ConfigWindow.Close(frm)
         End Try
