@@ -103,8 +103,9 @@ Partial Public Class Start
         e.DrawBackground()
 
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
-            Dim selectionBrush As Brush = New SolidBrush(Color.FromArgb(0, 97, 125))
-            e.Graphics.FillRectangle(selectionBrush, e.Bounds)
+            Using selectionBrush As Brush = New SolidBrush(Color.FromArgb(0, 97, 125))
+                e.Graphics.FillRectangle(selectionBrush, e.Bounds)
+            End Using
         End If
         Using b As New SolidBrush(e.ForeColor)
             ' Index −1 occurs for an empty list. Only the background and the focus rectangle are
