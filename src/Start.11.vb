@@ -220,15 +220,15 @@ Partial Public Class Start
                         s1 = s1.Substring(0, s1.Length - 1)
                     End If
                     ' Both handlers are detached before the combo box is changed, so that
-                    ' ResetText and SelectedIndex = 0 do not run cbPortChanged. This method does
-                    ' not add them back.
+                    ' ResetText and the new SelectedIndex do not run cbPortChanged. This method
+                    ' does not add them back.
                     RemoveHandler cbCommand.SelectedIndexChanged, AddressOf cbPortChanged
                     RemoveHandler cbCommand.SelectedValueChanged, AddressOf cbPortChanged
                     cbCommand.ResetText()
                     ' The combo box items are not cleared here; the new result is added to any
                     ' existing items.
                     cbCommand.Items.Add(CheckDB.CheckBoot(s1))
-                    cbCommand.SelectedIndex = 0
+                    cbCommand.SelectedIndex = cbCommand.Items.Count - 1
                 End If
             End If
         Next
@@ -489,7 +489,7 @@ Partial Public Class Start
                     RemoveHandler cbCommand.SelectedValueChanged, AddressOf cbPortChanged
                     cbCommand.ResetText()
                     cbCommand.Items.Add(CheckDB.CheckShtd(s1))
-                    cbCommand.SelectedIndex = 0
+                    cbCommand.SelectedIndex = cbCommand.Items.Count - 1
                 End If
             End If
         Next
@@ -531,7 +531,7 @@ Partial Public Class Start
                     ' False checks the value against main menu commands; the sub menu pass below
                     ' passes True.
                     cbCommand.Items.Add(CheckDB.CheckRunning(s1, False))
-                    cbCommand.SelectedIndex = 0
+                    cbCommand.SelectedIndex = cbCommand.Items.Count - 1
                 End If
             End If
             ' *************************** Command = Sub menu
@@ -556,7 +556,7 @@ Partial Public Class Start
                         cbSub.ResetText()
 
                         cbSub.Items.Add(CheckDB.CheckRunning(s1, True))
-                        cbSub.SelectedIndex = 0
+                        cbSub.SelectedIndex = cbSub.Items.Count - 1
                     End If
                 End If
             End If
