@@ -62,6 +62,11 @@ Partial Public Class Start
             'If the program execution reaches here, your webserver is most probably up and running!
         Catch ex As Exception
             StrInput = String.Empty
+            Dim webEx As WebException = TryCast(ex, WebException)
+            If webEx IsNot Nothing AndAlso webEx.Response IsNot Nothing Then webEx.Response.Close()
+        Finally
+            If wStrm IsNot Nothing Then wStrm.Close()
+            If wResp IsNot Nothing Then wResp.Close()
         End Try
 
         ' Return website html data as a string.
