@@ -196,13 +196,13 @@ Partial Public Class Start
         If Kat1 = Kat1_old Then
 
         Else
-            ' The old value is updated before the load. If the load throws, the exception is
-            ' swallowed, and choosing the same category again will not retry. Only a change to a
-            ' different category reloads the list.
-            Kat1_old = Kat1
+            ' The old value is updated only after the load succeeds. If the load throws, the
+            ' message is shown and choosing the same category again retries the load.
             Try
                 LoadDevice1cb(cbKat1.SelectedValue)
+                Kat1_old = Kat1
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -213,10 +213,11 @@ Partial Public Class Start
         If Kat2 = Kat2_old Then
 
         Else
-            Kat2_old = Kat2
             Try
                 LoadDevice2cb(cbKat2.SelectedValue)
+                Kat2_old = Kat2
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -227,10 +228,11 @@ Partial Public Class Start
         If Kat3 = Kat3_old Then
 
         Else
-            Kat3_old = Kat3
             Try
                 LoadDevice3cb(cbKat3.SelectedValue)
+                Kat3_old = Kat3
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -241,10 +243,11 @@ Partial Public Class Start
         If Kat4 = Kat4_old Then
 
         Else
-            Kat4_old = Kat4
             Try
                 LoadDevice4cb(cbKat4.SelectedValue)
+                Kat4_old = Kat4
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
