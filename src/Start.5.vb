@@ -182,9 +182,8 @@ Partial Public Class Start
         For Runnumber = 1 To LaufnummerRun
 
             VarPageBoot = True
-            ' VarCbSubCombo first holds the row's device combo "cbRun". Clearing is decided by
-            ' that combo alone, and the row's sub command is cleared with it whatever cbSub has
-            ' selected.
+            ' VarCbSubCombo first holds the row's device combo "cbRun", which decides clearing of
+            ' the main command. The row's sub command is then decided by its own combo "cbSub".
             VarCbSubCombo = tpRun.Controls.Item("cbRun" & Runnumber)
 
             If VarCbSubCombo.SelectedIndex = 0 Then
@@ -211,6 +210,26 @@ Partial Public Class Start
                 VarCbCommand = tpRun.Controls.Item("cbRunCommand" & Runnumber)
                 VarCbCommand.ResetText()
                 VarCbCommand.Items.Clear()
+            End If
+
+            VarPageBoot = True
+            VarCbSubCombo = tpRun.Controls.Item("cbSub" & Runnumber)
+
+            If VarCbSubCombo.SelectedIndex = 0 Then
+                If dev1_change = False Then VarPageBoot = False
+            ElseIf VarCbSubCombo.SelectedIndex = 1 Then
+                If dev2_change = False Then VarPageBoot = False
+            ElseIf VarCbSubCombo.SelectedIndex = 2 Then
+                If dev3_change = False Then VarPageBoot = False
+            ElseIf VarCbSubCombo.SelectedIndex = 3 Then
+                If dev4_change = False Then VarPageBoot = False
+            ElseIf VarCbSubCombo.SelectedIndex = 4 Then
+                VarPageBoot = False
+            ElseIf VarCbSubCombo.SelectedIndex = 5 Then
+                VarPageBoot = False
+            End If
+
+            If VarPageBoot Then
 
                 VarCbSub = tpRun.Controls.Item("cbxSub" & Runnumber)
                 VarCbSub.Checked = False
@@ -579,21 +598,21 @@ Partial Public Class Start
         Else
             Try
                 spSynora.PortName = cbSerialPort.Text
-                ' COMPort is set before Open, so it holds the typed name even when opening fails.
-                COMPort = cbSerialPort.Text
+                ' COMPort is set only after a successful open.
                 ' Reads such as ReadLine give up with a TimeoutException after 3 seconds.
                 spSynora.ReadTimeout = 3000
                 spSynora.BaudRate = 38400
                 ' Lines read with ReadLine and written with WriteLine end with a carriage return.
                 spSynora.NewLine = vbCr
-                ' A missing or busy port makes Open throw. The empty Catch hides that, and the
+                ' A missing or busy port makes Open throw. The Catch shows the message, and the
                 ' button text changes only after a successful open.
                 spSynora.Open()
                 If spSynora.IsOpen = True Then
+                    COMPort = cbSerialPort.Text
                     BtnSerialPort.Text = "Close Serial Port"
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "COM-Port not open!")
             End Try
         End If
 

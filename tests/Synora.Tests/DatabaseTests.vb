@@ -199,6 +199,15 @@ Public Class DatabaseTests
         Assert.Empty(Texts(frm.cbBootCommand1))
         Assert.Equal("SOURCE 30", frm.tbShtdCommand1.Text)
         Assert.Equal("MVUP", frm.tbRunCommand1.Text)
+
+        ' A new device on port 1 clears the sub command that used port 1 and keeps the main
+        ' command of port 4.
+        frm.tcSynora.SelectedTab = frm.tpRun
+        frm.cbxSub1.Checked = True : frm.cbSub1.SelectedIndex = 0 : frm.tbRunCommandSub1.Text = "PWR ON"
+        frm.tcSynora.SelectedTab = frm.tpGeneral
+        PickDevice(frm, 1, "Beamer", "Epson EB-1")
+        frm.btnSave.PerformClick()
+        Assert.Equal({"MVUP", ""}, {frm.tbRunCommand1.Text, frm.tbRunCommandSub1.Text})
     End Sub
 
     <Fact>

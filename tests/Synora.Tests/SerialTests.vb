@@ -23,7 +23,9 @@ Friend Class RecordingPort
         frm.cbSerialPort.Items.Clear()
         frm.cbSerialPort.Items.Add("/nonexistent/synora-port")
         frm.cbSerialPort.SelectedIndex = 0
-        frm.BtnSerialPort.PerformClick()
+        Using New Dialogs()
+            frm.BtnSerialPort.PerformClick()
+        End Using
         Dim port = frm.spSynora
         Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim recorder As New RecordingPort(GetType(IO.Ports.SerialPort).Assembly.GetType("System.IO.Ports.ISerialStream")) With {.port = port}
@@ -204,7 +206,11 @@ Public Class SerialTests
             frm.cbSerialPort.Items.Clear()
             frm.cbSerialPort.Items.Add("/nonexistent/synora-port")
             frm.cbSerialPort.SelectedIndex = 0
-            frm.BtnSerialPort.PerformClick()
+            Using d As New Dialogs()
+                frm.BtnSerialPort.PerformClick()
+                ' The failed open is reported.
+                Assert.Single(d.Messages)
+            End Using
             Assert.Equal("Open Serial Port", frm.BtnSerialPort.Text)
             Assert.False(frm.spSynora.IsOpen)
             ' A click on the port list lists the machine's ports anew (none is opened).
