@@ -80,9 +80,13 @@ Partial Public Class Start
 
     'Button to activate Testmode in general Tab
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        spSynora.WriteLine("#{")
-        GlobaleVariabeln.Testmodus = "On"
-        Testmode.Show()
+        If spSynora.IsOpen = True Then
+            spSynora.WriteLine("#{")
+            GlobaleVariabeln.Testmodus = "On"
+            Testmode.Show()
+        Else
+            MsgBox("Serial Port is not open!", vbExclamation, "COM-Port not open!")
+        End If
     End Sub
 
     'Button to Deactivate Testmode in General Tab
@@ -93,7 +97,7 @@ Partial Public Class Start
 
     'Button for activating DB Modul in "Change Database"
     Private Sub Button9_Click_1(sender As Object, e As EventArgs) Handles Button9.Click
-        My.Settings.SetUserOverride("DBConnectionString", "Data Source=(LocalDB) \ MSSQLLocalDB;AttachDbFilename=D:\jsmith\Desktop\DFM.mdf;Integrated Security=True;Connect Timeout=30")
+        My.Settings.SetUserOverride("DBConnectionString", My.Settings.DBServer + ";AttachDbFilename=" + GlobaleVariabeln.DBPfad + ";Connect Timeout=30")
     End Sub
 
     'Button to Refresh Database in "Change Database"
@@ -290,7 +294,7 @@ Partial Public Class Start
         Dim fd As OpenFileDialog = New OpenFileDialog()
 
         fd.DefaultExt = "mdf"
-        fd.InitialDirectory = "c\"
+        fd.InitialDirectory = "C:\"
         fd.Filter = "Database|*.mdf"
         fd.Title = "Select file"
 
