@@ -21,8 +21,8 @@ Public NotInheritable Class StartScreen
         End If
 
         ' Versionsanzeigen sollen mithilfe der Infos zur Assembly formatiert werden.
-        Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major,
-                                                          My.Application.Info.Version.Minor)
+        Version.Text = System.String.Format("Version {0}.{1}.{2}", My.Application.Info.Version.Major,
+                                                          My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
 
         ' Copyright-Info abrufen.
         Copyright.Text = My.Application.Info.Copyright
