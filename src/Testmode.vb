@@ -16,11 +16,16 @@ Public Class Testmode
     ''' </summary>
     Private Sub Testmode_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Sends ends sign, disables flag, activates buttons and hides  notification at StartWindow
-        Start.spSynora.WriteLine("#}")
-        ' If the write above throws, this reset and the button reactivation are skipped.
-        GlobaleVariabeln.Testmodus = "Off"
-        Start.ActivateButtons()
-        Start.lbTestmode.Visible = False
+        Try
+            Start.spSynora.WriteLine("#}")
+        Catch ex As Exception
+        Finally
+            ' A write that fails on a closed or unplugged port does not stop the window from
+            ' closing, and the flag, buttons and notice are always reset.
+            GlobaleVariabeln.Testmodus = "Off"
+            Start.ActivateButtons()
+            Start.lbTestmode.Visible = False
+        End Try
     End Sub
 
     Private Sub Testmode_Load(sender As Object, e As EventArgs) Handles MyBase.Load
