@@ -26,8 +26,9 @@ Partial Public Class Start
 
         ' Selected items get a custom fill over the default background.
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
-            Dim BrushB As Brush = New SolidBrush(Color.FromArgb(0, 97, 125))
-            e.Graphics.FillRectangle(BrushB, e.Bounds)
+            Using BrushB As Brush = New SolidBrush(Color.FromArgb(0, 97, 125))
+                e.Graphics.FillRectangle(BrushB, e.Bounds)
+            End Using
         End If
 
         Using s As New SolidBrush(e.ForeColor)
