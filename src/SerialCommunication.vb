@@ -133,9 +133,9 @@ Public Module SerialCommunication
 
         ' Fields 33 onward are read inside this Try. If the reply lacks them or one is malformed,
         ' the catch disables the media-control group. If the three Rx fields were not all read,
-        ' it also unticks the three Rx boxes and stores "1" for each ActivateRx, which
-        ' SendRSSettings then writes back; otherwise the boxes follow the values read. Controls
-        ' filled before the failing field keep their new values.
+        ' it stores "1" for each ActivateRx, which SendRSSettings then writes back. The three Rx
+        ' boxes then follow the ActivateRx values. Controls filled before the failing field keep
+        ' their new values.
         Dim rxRead As Boolean = False
         Try
             ActivateRx1 = RxInfoValues(33).Substring(1)
@@ -237,18 +237,14 @@ Public Module SerialCommunication
 
         Catch ex As Exception
             GUI.EnableDisableGroupBox(Form.gbMediaControl, Form, False)
-            If rxRead Then
-                GUI.AppendCheckBoxes(Form.cbxActiveRx1, ActivateRx1 = "2")
-                GUI.AppendCheckBoxes(Form.cbxActiveRx2, ActivateRx2 = "2")
-                GUI.AppendCheckBoxes(Form.cbxActiveRx3, ActivateRx3 = "2")
-            Else
-                GUI.AppendCheckBoxes(Form.cbxActiveRx1, False)
-                GUI.AppendCheckBoxes(Form.cbxActiveRx2, False)
-                GUI.AppendCheckBoxes(Form.cbxActiveRx3, False)
+            If Not rxRead Then
                 ActivateRx1 = "1"
                 ActivateRx2 = "1"
                 ActivateRx3 = "1"
             End If
+            GUI.AppendCheckBoxes(Form.cbxActiveRx1, ActivateRx1 = "2")
+            GUI.AppendCheckBoxes(Form.cbxActiveRx2, ActivateRx2 = "2")
+            GUI.AppendCheckBoxes(Form.cbxActiveRx3, ActivateRx3 = "2")
         End Try
     End Sub
 
