@@ -183,9 +183,6 @@ Public Class FWUpdate
         Catch ex As Exception
             Dim message = MsgBox("COM-Port could not be opened. Please reconnect the SYNORA to your computer and try it again.", MsgBoxStyle.Exclamation, "COM-Port couldn't be opened!")
             p.StandardInput.WriteLine("exit")
-            ControlBox = True
-            Timer1.Stop()
-            pbProgressBar.Value = 0
             Return
         End Try
 
