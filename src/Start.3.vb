@@ -56,9 +56,6 @@ Partial Public Class Start
             ' Read stream to end as a string.
             StrInput = wStrm.ReadToEnd
 
-            wResp.Close()
-            wStrm.Close()
-
             'If the program execution reaches here, your webserver is most probably up and running!
         Catch ex As Exception
             StrInput = String.Empty
