@@ -263,9 +263,9 @@ Partial Public Class Start
                 Case "FW"
                     SynoraFW = s(1)
 
-                    tbFWVersion.Text = ""
+                    AppendTextBoxes(tbFWVersion, "")
                     AppendTextBoxes(tbFWVersion, SynoraFW)
-                    tbFWVersion.Text = SynoraFW
+                    AppendTextBoxes(tbFWVersion, SynoraFW)
 
             End Select
             GlobaleVariabeln.Incoming = "" 'Buffer loeschen

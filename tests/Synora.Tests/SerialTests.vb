@@ -418,10 +418,17 @@ Public Class SerialTests
             ' .NET hands a control without a window handle over through its form; Mono needs the
             ' control's own handle for that (the version box on the main window is hidden).
             Dim handle = frm.tbFWVersion.Handle
+            ' The reply arrives on the port's thread; the version box changes only on the window's.
+            Dim threads As New List(Of Integer)
+            AddHandler frm.tbFWVersion.TextChanged, Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
             window.btnGetFWVersion.PerformClick()
             port.Receive("FW" & vbCrLf & "2.1.0" & vbCrLf)
             Assert.Equal({"#%"}, port.Lines())
             Assert.Equal("2.1.0", window.tbFWVersion.Text)
+            window.btnGetFWVersion.PerformClick()
+            port.Receive("FW" & vbCrLf & "2.2.0" & vbCrLf)
+            Assert.Equal("2.2.0", window.tbFWVersion.Text)
+            Assert.All(threads, Sub(id) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, id))
             window.Close()
             Assert.Equal("Close Serial Port", frm.BtnSerialPort.Text)
             frm.BtnSerialPort.PerformClick()
