@@ -161,6 +161,12 @@ Public Module xPico
         Dim dataReceived As Byte()
         Dim b As Byte
 
+        ' A pasted address has not passed the box's KeyUp check; an octet above 255 would throw
+        ' below, after port 30718 is bound.
+        If Start.IsValidIPAddress(Start.mtbIPxPicoNew.Text) = False Then
+            Exit Sub
+        End If
+
         Start.btnSetxPicoIP.Enabled = False
         Start.btnSearchSynora.Enabled = False
         Start.btnSetEth1new.Enabled = False
@@ -226,8 +232,8 @@ Public Module xPico
         Dim xPicoMACbyte5 As Integer = Convert.ToInt32(SplitMAC(0), 16)
         Dim xPicoMACbyte6 As Integer = Convert.ToInt32(SplitMAC(1), 16)
 
-        ' Convert.ToByte throws OverflowException for values above 255, and nothing here catches
-        ' it.
+        ' Convert.ToByte throws OverflowException for values above 255. The address was checked at
+        ' the top, and each MAC byte has two hex digits.
         Dim byteInetAddress1 As Byte = Convert.ToByte(xPicoIPbyte1)
         Dim byteInetAddress2 As Byte = Convert.ToByte(xPicoIPbyte2)
         Dim byteInetAddress3 As Byte = Convert.ToByte(xPicoIPbyte3)

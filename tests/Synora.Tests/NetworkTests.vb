@@ -128,6 +128,13 @@ Public Class NetworkTests
         Type(frm.mtbIPxPicoNew, "127000000003")
         frm.btnSearchSynora.PerformClick()
         Assert.True(frm.btnSetxPicoIP.Enabled)
+        ' A pasted address releases no key, so the box's own check has not seen it.
+        frm.mtbIPxPicoNew.Text = "300000000003"
+        Using d As New Dialogs()
+            frm.btnSetxPicoIP.PerformClick()
+            Assert.Equal({"IP address is not valid!"}, d.Messages)
+        End Using
+        Type(frm.mtbIPxPicoNew, "127000000003")
         frm.btnSetxPicoIP.PerformClick()
         Assert.Equal({"127.0.0.3          MAC: 00:80:A3:12:3F:0A"}, frm.lbSynora.Items.Cast(Of String))
     End Sub
