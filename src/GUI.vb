@@ -681,7 +681,7 @@ Public Module GUI
             Start.tpRun.Controls.Add(tb)
             Start.tpRun.Controls.Add(mtbChannelName)
             Start.tpRun.Controls.Add(cbxHexOnly)
-            Start.tpBoot.Controls.Add(cbCommChn)
+            Start.tpRun.Controls.Add(cbCommChn)
         End If
 
         AddHandler tb.MouseHover, AddressOf Start.tbMouseHover
