@@ -265,7 +265,6 @@ Partial Public Class Start
 
                     AppendTextBoxes(tbFWVersion, "")
                     AppendTextBoxes(tbFWVersion, SynoraFW)
-                    AppendTextBoxes(tbFWVersion, SynoraFW)
 
             End Select
             GlobaleVariabeln.Incoming = "" 'Buffer loeschen
